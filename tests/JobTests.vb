@@ -39,7 +39,7 @@ Public Class JobTests
                 {form.btnVertTank, form.pnlVertTank}, {form.btnRectTank, form.pnlRectTank},
                 {form.btnVolConvert, form.pnlVolConvert}, {form.btnAbout, form.pnlAbout}, {form.btnHorizTank, form.pnlHorizTank}}
             For Each pair In pairs
-                Raise(pair.Key, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                ClickMenu(pair.Key)
                 Assert.That(pair.Value.Visible, pair.Key.Name)
                 Assert.That(pair.Key.BackColor, [Is].EqualTo(Orange))
                 Assert.That(form.Controls.OfType(Of Panel).Count(Function(panel) panel.Visible), [Is].EqualTo(1))
@@ -72,7 +72,7 @@ Public Class JobTests
     <Test>
     Public Sub VerticalTankGivesCapacityContentsAndPicture()
         Using form As Form1 = OpenForm()
-            Raise(form.btnVertTank, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            ClickMenu(form.btnVertTank)
             form.txtVertDiameter.Text = "1000"
             form.txtVertHeight.Text = "2000"
             form.txtVertLiquidHeight.Text = "500"
@@ -86,7 +86,7 @@ Public Class JobTests
     <Test>
     Public Sub RectangularTankInInchesGivesCapacityContentsAndPicture()
         Using form As Form1 = OpenForm()
-            Raise(form.btnRectTank, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            ClickMenu(form.btnRectTank)
             form.txtRectLength.Text = "100"
             form.txtRectWidth.Text = "100"
             form.txtRectHeight.Text = "100"
@@ -102,7 +102,7 @@ Public Class JobTests
     <Test>
     Public Sub CalculateFadesEveryResultLabelInToItsOwnColour()
         Using form As Form1 = OpenForm()
-            Raise(form.btnVertTank, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            ClickMenu(form.btnVertTank)
             form.txtVertDiameter.Text = "1000"
             form.txtVertHeight.Text = "1000"
             form.txtVertLiquidHeight.Text = "1000"
@@ -123,7 +123,7 @@ Public Class JobTests
     <Test>
     Public Sub VolumeConversionShowsFigureAndUnit()
         Using form As Form1 = OpenForm()
-            Raise(form.btnVolConvert, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            ClickMenu(form.btnVolConvert)
             form.txtInputVolume.Text = "10"
             form.lstConvertFrom.SelectedIndex = 4
             form.lstConvertTo.SelectedIndex = 0

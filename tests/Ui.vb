@@ -1,5 +1,5 @@
-' Test helpers: open Form1 as the program creates it, let its message loop run, and answer the
-' message boxes and link targets that a job opens.
+' Test helpers: open Form1 as the program creates it, let its message loop run, click its menu
+' buttons and answer the message boxes that a job opens.
 Module Ui
 
     Function OpenForm() As Form1
@@ -22,6 +22,11 @@ Module Ui
     Sub Raise(ByVal control As Control, ByVal method As String, ByVal e As EventArgs)
         control.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, _
             Nothing, New Type() {e.GetType()}, Nothing).Invoke(control, New Object() {e})
+    End Sub
+
+    ''' <summary>Releases the mouse on a menu button, which is what switches Form1's panels.</summary>
+    Sub ClickMenu(ByVal button As Button)
+        Raise(button, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
     End Sub
 
     ''' <summary>Runs the action, closing any message box it shows; returns the box's texts, or "" when none showed.</summary>
