@@ -257,10 +257,10 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Hands WebsiteLink to Process.Start, which opens it with the shell's default handler for that
-    ''' kind of target.
+    ''' kind of target; under Unix that handler is xdg-open, which Mono's shell execute of a URL does not reach.
     ''' </summary>
     Private Sub linkWebsite_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles linkWebsite.LinkClicked
-        Process.Start(WebsiteLink)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then Process.Start("xdg-open", WebsiteLink) Else Process.Start(WebsiteLink)
 
     End Sub
 
@@ -680,7 +680,7 @@ Partial Public Class Form1
     ''' Opens WebsiteLink the same way as linkWebsite_LinkClicked.
     ''' </summary>
     Private Sub linkAboutVisitWebsite_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles linkAboutVisitWebsite.Click
-        Process.Start(WebsiteLink)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then Process.Start("xdg-open", WebsiteLink) Else Process.Start(WebsiteLink)
 
     End Sub
 

@@ -146,4 +146,33 @@ Public Class JobTests
         End Using
     End Sub
 
+    <Test>
+    Public Sub AboutLinksHandTheWebsiteToTheDesktopOpener()
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "opener" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(folder)
+        Dim opened As String = IO.Path.Combine(folder, "opened")
+        IO.File.WriteAllText(IO.Path.Combine(folder, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" >> " & opened & vbLf)
+        Process.Start("chmod", "+x " & IO.Path.Combine(folder, "xdg-open")).WaitForExit()
+        Dim path As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", folder & ":" & path)
+        Try
+            Using form As Form1 = OpenForm()
+                Raise(form.linkWebsite, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(form.linkWebsite.Links(0)))
+                ClickMenu(form.btnAbout)
+                Raise(form.linkAboutVisitWebsite, "OnClick", EventArgs.Empty)
+            End Using
+            Dim until As Date = Date.Now.AddSeconds(5)
+            Do Until (IO.File.Exists(opened) AndAlso IO.File.ReadAllLines(opened).Length = 2) OrElse Date.Now > until
+                Threading.Thread.Sleep(50)
+            Loop
+            Dim lines As String() = IO.File.ReadAllLines(opened)
+            Assert.That(lines.Length, [Is].EqualTo(2))
+            For Each line In lines
+                StringAssert.StartsWith("http://www.tankvendor.example/?utm_source=", line)
+            Next
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path)
+        End Try
+    End Sub
+
 End Class
