@@ -257,11 +257,19 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Hands WebsiteLink to Process.Start, which opens it with the shell's default handler for that
-    ''' kind of target; under Unix that handler is xdg-open, which Mono's shell execute of a URL does not reach.
+    ''' kind of target.
     ''' </summary>
     Private Sub linkWebsite_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles linkWebsite.LinkClicked
-        If Environment.OSVersion.Platform = PlatformID.Unix Then Process.Start("xdg-open", WebsiteLink) Else Process.Start(WebsiteLink)
+        OpenWebsite()
 
+    End Sub
+
+    ''' <summary>
+    ''' Under Unix names the default handler, xdg-open, since Mono's shell execute of a URL gives up
+    ''' once it has found it.
+    ''' </summary>
+    Private Sub OpenWebsite()
+        If Environment.OSVersion.Platform = PlatformID.Unix Then Process.Start("xdg-open", WebsiteLink) Else Process.Start(WebsiteLink)
     End Sub
 
 #End Region
@@ -680,7 +688,7 @@ Partial Public Class Form1
     ''' Opens WebsiteLink the same way as linkWebsite_LinkClicked.
     ''' </summary>
     Private Sub linkAboutVisitWebsite_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles linkAboutVisitWebsite.Click
-        If Environment.OSVersion.Platform = PlatformID.Unix Then Process.Start("xdg-open", WebsiteLink) Else Process.Start(WebsiteLink)
+        OpenWebsite()
 
     End Sub
 
