@@ -347,8 +347,8 @@ Public Class VolumeCalculation
             Case Measurements.Millimeters
 
                 ' Capacity fields are written only for a positive volume, so a zero volume leaves
-                ' the figures from the previous calculation in place; the liquid fields below
-                ' follow the same rule.
+                ' the figures from the previous calculation in place; the liquid fields below are
+                ' written for a zero volume too, so an emptied tank reports no liquid.
                 If Tankvolume > 0 Then
                     ' One litre is 1e6 mm³ and one cubic metre is 1e9 mm³, so 3.1416e9 mm³ becomes
                     ' 3141.6 litres and 3.14 m³.
@@ -360,7 +360,7 @@ Public Class VolumeCalculation
                     _CapacityCuft = (Tankvolume * 0.00000003531466)
                 End If
 
-                If LiquidVolume > 0 Then
+                If LiquidVolume >= 0 Then
                     _RemainingLitre = (LiquidVolume * 0.000001)
                     _RemainingMeter = (LiquidVolume * 0.000000001)
                     _RemainingGallonUK = (LiquidVolume * 0.0000002199692)
@@ -385,7 +385,7 @@ Public Class VolumeCalculation
                     _CapacityCuft = (Tankvolume * 0.000578)
                 End If
 
-                If LiquidVolume > 0 Then
+                If LiquidVolume >= 0 Then
 
                     _RemainingLitre = (LiquidVolume * 0.016387064)
                     _RemainingMeter = ((LiquidVolume * 0.016387064) / 1000)

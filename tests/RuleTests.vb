@@ -19,6 +19,18 @@ Public Class RuleTests
     End Sub
 
     <Test>
+    Public Sub ATankRecalculatedEmptyReportsNoLiquid()
+        For Each unit In {VolumeCalculation.Measurements.Millimeters, VolumeCalculation.Measurements.Inches}
+            Dim tank As New VolumeCalculation With {.Diameter = 1000, .Height = 1000, .LiquidHeight = 500, .Measurement = unit}
+            tank.CalculateVerticalCylindricalTank()
+            tank.LiquidHeight = 0
+            tank.CalculateVerticalCylindricalTank()
+            Assert.That({tank.RemainingLitre, tank.RemainingMeter, tank.RemainingGallonUK, tank.RemainingGallonUS, tank.RemainingBBL, tank.RemainingCuft, tank.PercentageFull},
+                        [Is].All.EqualTo(0), unit.ToString)
+        Next
+    End Sub
+
+    <Test>
     Public Sub MillimetersAndInchesTakeTheirOwnFactors()
         Dim metric As New VolumeCalculation With {.Length = 1000, .Width = 1000, .Height = 1000, .LiquidHeight = 1000}
         metric.CalculateRectangularTank()
