@@ -251,7 +251,9 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Form1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         ' Draws a orange line on top of the menu bar.
-        e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(255, 102, 0)), 0, 65, 892, 5)
+        Using orangeBrush As New SolidBrush(Color.FromArgb(255, 102, 0))
+            e.Graphics.FillRectangle(orangeBrush, 0, 65, 892, 5)
+        End Using
 
     End Sub
 
@@ -368,6 +370,7 @@ Partial Public Class Form1
         e.Graphics.DrawLine(penGray20, 614, 55, 614, 150)
         e.Graphics.DrawLine(penGray20, 20, 233, 850, 233)
         e.Graphics.DrawLine(penGray20, 436, 270, 436, 375)
+        penGray20.Dispose()
 
     End Sub
 
@@ -460,6 +463,7 @@ Partial Public Class Form1
         e.Graphics.DrawLine(penGray20, 614, 55, 614, 150)
         e.Graphics.DrawLine(penGray20, 20, 233, 850, 233)
         e.Graphics.DrawLine(penGray20, 436, 270, 436, 375)
+        penGray20.Dispose()
 
     End Sub
 
@@ -553,6 +557,7 @@ Partial Public Class Form1
         e.Graphics.DrawLine(penGray20, 614, 55, 614, 178)
         e.Graphics.DrawLine(penGray20, 20, 233, 850, 233)
         e.Graphics.DrawLine(penGray20, 436, 270, 436, 375)
+        penGray20.Dispose()
 
     End Sub
 
@@ -653,6 +658,7 @@ Partial Public Class Form1
         e.Graphics.DrawLine(penGray20, 204, 20, 204, 159)
         e.Graphics.DrawLine(penGray20, 424, 20, 424, 159)
         e.Graphics.DrawLine(penGray20, 640, 20, 640, 159)
+        penGray20.Dispose()
 
     End Sub
 
@@ -668,6 +674,7 @@ Partial Public Class Form1
             ' Draw the background of the selected item.
             Dim RectBackColor As New SolidBrush(Color.FromArgb(255, 102, 0))
             e.Graphics.FillRectangle(RectBackColor, e.Bounds)
+            RectBackColor.Dispose()
         End If
         ' Draw the current item text based on the current Font and the custom brush settings.
         Using myBrush As New SolidBrush(e.ForeColor)
