@@ -644,7 +644,7 @@ Partial Public Class Form1
 
         ' The unit label reuses the chosen list text as shown, not the lower-cased form used for
         ' matching.
-        lblConvertResultType.Text = String.Format("{0}", lstConvertTo.SelectedItem.ToString)
+        lblConvertResultType.Text = lstConvertTo.SelectedItem.ToString
 
     End Sub
 
